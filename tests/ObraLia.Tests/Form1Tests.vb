@@ -35,7 +35,10 @@ Public Class Form1Tests
     Public Sub LogoClickShowsTheMaker()
         Ui.Run(Sub()
                    MyProject.Forms.Form1.Show()
-                   Dim message = Ui.MessageAfter(Sub() MyProject.Forms.Form1.PictureBox1.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(MyProject.Forms.Form1.PictureBox1, {EventArgs.Empty}))
+                   ' A PictureBox has no PerformClick: raise its Click as a mouse click does.
+                   Dim logo = MyProject.Forms.Form1.PictureBox1
+                   Dim onClick = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                   Dim message = Ui.MessageAfter(Sub() onClick.Invoke(logo, {EventArgs.Empty}))
                    Assert.Equal("Yapımcı: Deniz 'Kodcu' Örnekoğlu", message)
                End Sub)
     End Sub
