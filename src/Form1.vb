@@ -150,6 +150,7 @@ Public Class Form1
         Else
             MsgBox("Kayıtlı öğrenci bulunamadı. Lütfen okul numaranızı giriniz.")
             Application.Exit()
+            Exit Sub
         End If
 GirişBaşarılı:
         ' Hide rather than Close keeps this form and TextBox2 alive, so the stored name stays

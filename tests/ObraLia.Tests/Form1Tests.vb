@@ -28,6 +28,7 @@ Public Class Form1Tests
                    Dim login = MyProject.Forms.Form1
                    Assert.Equal("Kayıtlı öğrenci bulunamadı. Lütfen okul numaranızı giriniz.", Ui.MessageAfter(Sub() Form1Tests.LogIn(number)))
                    Assert.True(login.IsDisposed)
+                   Assert.Empty(Application.OpenForms.OfType(Of Form2)())
                End Sub)
     End Sub
 
